@@ -386,12 +386,12 @@ Public Class frmNew
         Dim node As Xml.XmlElement
 
         ' Each child of the first Hashes element is read by position: child 0 as the hash, child 1
-        ' as the file name. The element names inside are not checked, and the XPath match is
-        ' case-sensitive.
+        ' as the file name, joined to txtAddDir as in ReadText. The element names inside are not
+        ' checked, and the XPath match is case-sensitive.
         nodeList = xDoc.SelectSingleNode("//Hashes").ChildNodes
 
         For Each node In nodeList
-            Me.lvCfrFiles.Items.Add(node.ChildNodes(1).InnerText).SubItems.Add(node.ChildNodes(0).InnerText)
+            Me.lvCfrFiles.Items.Add(IO.Path.Combine(Me.txtAddDir.Text, node.ChildNodes(1).InnerText)).SubItems.Add(node.ChildNodes(0).InnerText)
         Next
 
     End Sub
@@ -583,19 +583,19 @@ Public Class frmNew
                             .QuoteChar = """"
                             .WriteStartDocument()
                             .WriteComment("MD5 hash list created by Jane Doe's MD5Checker on " & DateTime.Now.ToUniversalTime.ToString("r"))
-                            ' Layout is a hashes root holding, per file, a hash element with
-                            ' FileName followed by MD5.
-                            .WriteStartElement("hashes")
+                            ' Layout is a Hashes root holding, per file, a hash element with
+                            ' MD5 followed by FileName, the order ReadXML reads.
+                            .WriteStartElement("Hashes")
                             For Each lvti As ListViewItem In lvFiles.Items
                                 fi = New IO.FileInfo(lvti.SubItems.Item(0).Text)
                                 .WriteStartElement("hash")
+                                .WriteElementString("MD5", lvti.SubItems(1).Text)
 
                                 If chkPath.Checked = True Then
                                     .WriteElementString("FileName", fi.FullName)
                                 Else
                                     .WriteElementString("FileName", fi.Name)
                                 End If
-                                .WriteElementString("MD5", lvti.SubItems(1).Text)
 
                                 .WriteEndElement() 'hash
                             Next
@@ -665,7 +665,7 @@ Public Class frmNew
 
     Public Sub cfrText()
         Dim lvi As New ListViewItem
-        For Each row As DataRow In rowsFromTextBox(txtClip.Text).Rows
+        For Each row As DataRow In rowsFromTextBox(txtClip.Text, Me).Rows
             ' The row's column 1 becomes the file name and column 0 the given hash.
             lvi = lvCfrText.Items.Add(row.Item(1))
             lvi.SubItems.Add(row.Item(0))
@@ -759,7 +759,7 @@ Public Class frmNew
     End Sub
 
     Private Sub tsbOpen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbOpen.Click
-        selectTab(CType(sender, ToolStripButton).Name)
+        selectTab(tsbComp.Name)
         Dim ris As DialogResult = ofdSource.ShowDialog
         If ris = Windows.Forms.DialogResult.OK Then
             Me.txtSource.Text = ofdSource.FileName

@@ -49,7 +49,9 @@ Module modMain
 
     End Function
 
-    Public Function rowsFromTextBox(ByVal Text As String) As DataTable
+    ' frmNew is the window the user sees: default form instances are kept per thread, and
+    ' cfrText calls this on its own thread.
+    Public Function rowsFromTextBox(ByVal Text As String, ByVal frmNew As frmNew) As DataTable
         Dim dtAll As New DataTable
         dtAll.Columns.Add("hash")
         dtAll.Columns.Add("path")
@@ -60,12 +62,12 @@ Module modMain
 
         For Each line As String In lines
             If Not line = "" AndAlso Not line.Substring(0, 1) = "#" Then
-                ' Needs prefix, 32 hash characters, suffix and one path character: prefix 2,
-                ' suffix 1 means at least 36.
-                If line.Length < Convert.ToInt16(frmNew.txtPre.Text) + 32 + Convert.ToInt16(frmNew.txtSuf.Text) + 1 Then
+                ' Needs prefix, 32 hash characters, the List page's Spaces and one path character:
+                ' prefix 2, spaces 1 means at least 36.
+                If line.Length < Convert.ToInt16(frmNew.txtPre.Text) + 32 + Convert.ToInt16(frmNew.NumericUpDown1.Text) + 1 Then
                     dtAll.Rows.Add("[Row Error]", "[Row Error]")
                 Else
-                    onerow = dtAll.Rows.Add(line.Substring(Convert.ToInt16(frmNew.txtPre.Text), 32), line.Substring(Convert.ToInt16(frmNew.txtPre.Text) + 32 + Convert.ToInt16(frmNew.txtSuf.Text)))
+                    onerow = dtAll.Rows.Add(line.Substring(Convert.ToInt16(frmNew.txtPre.Text), 32), line.Substring(Convert.ToInt16(frmNew.txtPre.Text) + 32 + Convert.ToInt16(frmNew.NumericUpDown1.Text)))
                     If frmNew.chkRel.Checked Then
                         ' Path.Combine keeps the listed path unchanged when it is already rooted.
                         onerow(1) = System.IO.Path.Combine(frmNew.txtPath.Text, CType(onerow(1), String))
