@@ -38,7 +38,9 @@ Public Class frmComp
         MD5Thread = New Thread(AddressOf LaunchCheck)
         With MD5Thread
             .Name = "MD5 Verification"
-            .Start()
+            ' Started once the form's message loop runs: Load can come before Invoke knows the
+            ' form's thread.
+            BeginInvoke(New MethodInvoker(AddressOf MD5Thread.Start))
         End With
     End Sub
 
@@ -46,18 +48,23 @@ Public Class frmComp
         ' Grid gets one entry per file, so Grid(k) stays aligned with list row k. An empty file
         ' array gives an empty Grid, and the loop adds no rows.
         ReDim Grid(mFilesArray.GetUpperBound(1))
-        Dim n As System.Windows.Forms.ListViewItem
+        Dim n As System.Windows.Forms.ListViewItem = Nothing
         Dim k As Integer
         For k = 0 To mFilesArray.GetUpperBound(1)
             Grid(k).Filename = mFilesArray(0, k)
             Grid(k).GiveHash = mFilesArray(1, k)
-            n = lvMain.Items.Add(Grid(k).Filename)
-            ' Icon 4 marks a row that is still being hashed. Below, it is replaced by 0 for a
-            ' match, 1 for a mismatch or row error, or 2 for a missing file.
-            n.ImageIndex = 4
-            n.SubItems.Add("[Hashing...]")
-            n.SubItems.Add(Grid(k).GiveHash)
-            n.SubItems.Add("Hashing...")
+            ' This runs on MD5Thread: the list is changed on the form's thread through Invoke, and
+            ' only the hashing stays here.
+            Invoke(New MethodInvoker(
+                Sub()
+                    n = lvMain.Items.Add(Grid(k).Filename)
+                    ' Icon 4 marks a row that is still being hashed. Below, it is replaced by 0 for a
+                    ' match, 1 for a mismatch or row error, or 2 for a missing file.
+                    n.ImageIndex = 4
+                    n.SubItems.Add("[Hashing...]")
+                    n.SubItems.Add(Grid(k).GiveHash)
+                    n.SubItems.Add("Hashing...")
+                End Sub))
             If IO.File.Exists(mFilesArray(0, k)) Then
                 Grid(k).CalcHash = Worker.HashFiles(mFilesArray(0, k))
                 If Grid(k).GiveHash = Grid(k).CalcHash Then
@@ -81,13 +88,16 @@ Public Class frmComp
                 Grid(k).Info = "File not found"
                 Grid(k).icon = 2
             End If
-            n.SubItems(1).Text = Grid(k).Info
-            n.SubItems(2).Text = Grid(k).GiveHash
-            n.SubItems(3).Text = Grid(k).CalcHash
-            n.ImageIndex = Grid(k).icon
-            n.EnsureVisible()
+            Invoke(New MethodInvoker(
+                Sub()
+                    n.SubItems(1).Text = Grid(k).Info
+                    n.SubItems(2).Text = Grid(k).GiveHash
+                    n.SubItems(3).Text = Grid(k).CalcHash
+                    n.ImageIndex = Grid(k).icon
+                    n.EnsureVisible()
+                End Sub))
         Next
-        lblWait.Text = "Hashing complete. Please check results and errors on each row."
+        Invoke(New MethodInvoker(Sub() lblWait.Text = "Hashing complete. Please check results and errors on each row."))
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -63,7 +63,9 @@ Public Class frmFileRes
         btnCopy.Enabled = False
         With MD5Thread
             .Name = "HashFiles"
-            .Start()
+            ' Started once the form's message loop runs: Load can come before Invoke knows the
+            ' form's thread.
+            BeginInvoke(New MethodInvoker(AddressOf MD5Thread.Start))
         End With
     End Sub
 
@@ -101,6 +103,7 @@ Public Class frmFileRes
         Next
         ' Passing True keeps the text on the clipboard after the program exits.
         Clipboard.SetDataObject(mdCopied.ToString, True)
+        Saved = True
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
@@ -116,32 +119,44 @@ Public Class frmFileRes
 
     Private Sub LaunchHashing()
         Worker.WorkerActive = True
-        Dim CurrentItem As ListViewItem
+        Dim CurrentItem As ListViewItem = Nothing
         Dim i As Integer
 
         ' An empty FilesToHash gives an upper bound of -1, so no columns are made and the loop
         ' below never runs.
         ReDim FilesANDHash(1, mFilesToHash.GetUpperBound(0))
         For i = 0 To mFilesToHash.GetUpperBound(0)
-            CurrentItem = lvMain.Items.Add(mFilesToHash(i))
-            With CurrentItem
-                .SubItems.Add("Hashing...")
-                ' The item shows image 4 while its hash is computed, then image 0.
-                .ImageIndex = 4
-                ' The subitem reads "Hashing..." until HashFiles returns for this file.
-                .SubItems.Item(1).Text = Worker.HashFiles(mFilesToHash(i))
-                .ImageIndex = 0
-                ' Row 1 gets the item text (the path) and row 0 the hash subitem, not the reverse.
-                FilesANDHash(1, i) = .Text
-                FilesANDHash(0, i) = .SubItems.Item(1).Text
-                .EnsureVisible()
-            End With
+            ' This runs on MD5Thread: the controls are changed on the form's thread through Invoke,
+            ' and only the hashing stays here.
+            Invoke(New MethodInvoker(
+                Sub()
+                    CurrentItem = lvMain.Items.Add(mFilesToHash(i))
+                    CurrentItem.SubItems.Add("Hashing...")
+                    ' The item shows image 4 while its hash is computed, then image 0.
+                    CurrentItem.ImageIndex = 4
+                End Sub))
+            ' The subitem reads "Hashing..." until HashFiles returns for this file.
+            Dim Hash As String = Worker.HashFiles(mFilesToHash(i))
+            Invoke(New MethodInvoker(
+                Sub()
+                    With CurrentItem
+                        .SubItems.Item(1).Text = Hash
+                        .ImageIndex = 0
+                        ' Row 1 gets the item text (the path) and row 0 the hash subitem, not the reverse.
+                        FilesANDHash(1, i) = .Text
+                        FilesANDHash(0, i) = .SubItems.Item(1).Text
+                        .EnsureVisible()
+                    End With
+                End Sub))
         Next
 
         Worker.WorkerActive = False
-        lblWait.Text = "Hashing complete"
-        cmdSave.Enabled = True
-        btnCopy.Enabled = True
+        Invoke(New MethodInvoker(
+            Sub()
+                lblWait.Text = "Hashing complete"
+                cmdSave.Enabled = True
+                btnCopy.Enabled = True
+            End Sub))
     End Sub
 
     Private Sub SaveRoutine()
@@ -152,7 +167,7 @@ Public Class frmFileRes
             ' Saved is set before writing, and each Catch clears it if the write fails.
             Saved = True
             ' The extension is the last three characters, lowercased. A name ending in anything
-            ' but txt, md5 or xml writes no file.
+            ' but txt, md5 or xml writes no file and leaves Saved False.
             Select Case sfdMain.FileName.Substring(sfdMain.FileName.Length - 3).ToLower
                 Case "txt", "md5"
                     Dim Wr As TextWriter = Nothing
@@ -186,9 +201,10 @@ Public Class frmFileRes
                     End Try
                 Case "xml"
                     Dim i As Integer
-                    Dim Wr As New XmlTextWriter(sfdMain.FileName, _
-                                                System.Text.Encoding.UTF8)
+                    Dim Wr As XmlTextWriter = Nothing
                     Try
+                        Wr = New XmlTextWriter(sfdMain.FileName, _
+                                               System.Text.Encoding.UTF8)
                         With Wr
                             .Formatting = Xml.Formatting.Indented
                             .Indentation = 2
@@ -201,13 +217,14 @@ Public Class frmFileRes
                                                         DateTime.Now.ToUniversalTime))
                             .WriteStartElement("Hashes")
                             For i = 0 To FilesANDHash.GetUpperBound(1)
+                                ' MD5 comes before FileName, the order frmNew.ReadXML reads.
                                 .WriteStartElement("Hash")
-                                If chkPath.Checked = True Then
-                                    .WriteAttributeString("FileName", FilesANDHash(1, i))
-                                Else
-                                    .WriteAttributeString("FileName", FileFromPath(FilesANDHash(1, i)))
-                                End If
                                 .WriteElementString("MD5", FilesANDHash(0, i))
+                                If chkPath.Checked = True Then
+                                    .WriteElementString("FileName", FilesANDHash(1, i))
+                                Else
+                                    .WriteElementString("FileName", FileFromPath(FilesANDHash(1, i)))
+                                End If
                                 .WriteEndElement()
                             Next
                             .WriteEndDocument()
@@ -216,10 +233,12 @@ Public Class frmFileRes
                         MessageBox.Show("Unable to create the file, the error reported by the framework is:" & Environment.NewLine & ex.ToString(), "File error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Saved = False
                     Finally
-                        ' The writer is created outside the Try, so Wr is always set when Finally
-                        ' runs.
-                        Wr.Close()
+                        If Wr IsNot Nothing Then
+                            Wr.Close()
+                        End If
                     End Try
+                Case Else
+                    Saved = False
             End Select
         End If
     End Sub

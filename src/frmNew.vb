@@ -4,14 +4,7 @@ Public Class frmNew
 
     Private ReturnText As String
 
-    ''' <summary>
-    ''' batchHashing, cfrFiles and cfrText run on worker threads and write ListView items directly.
-    ''' This turns off the cross-thread check, which would otherwise throw on those writes when a
-    ''' debugger is attached.
-    ''' </summary>
     Private Sub frmNew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'why is this calling ?!?
-        Control.CheckForIllegalCrossThreadCalls = False
         'Declaring defaults
         lblHaStr.Text = "Type the string you want to hash in the textbox below and press 'Hash' button"
         ' Clip the TabControl to one page's bounds, here (4, 22) to (688, 426). The tab header
@@ -78,10 +71,10 @@ Public Class frmNew
         If sender Is btnBrowse Then
             'select a directory
             Dim fbd As New FolderBrowserDialog
-            fbd.ShowDialog()
-
-            txtPath.Text = fbd.SelectedPath
-            txtAddDir.Text = fbd.SelectedPath
+            If fbd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txtPath.Text = fbd.SelectedPath
+                txtAddDir.Text = fbd.SelectedPath
+            End If
         ElseIf sender Is btnSource Then
             Dim ris As DialogResult = ofdSource.ShowDialog
             If ris = Windows.Forms.DialogResult.OK Then
@@ -143,6 +136,8 @@ Public Class frmNew
     'handle browse for the multi files
     Private Sub cmdFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFiles.Click
         With ofdMain
+            ' Browse... on the File - Single page turns Multiselect off on this shared dialog.
+            .Multiselect = True
             Dim rmf As DialogResult
             rmf = .ShowDialog()
             If rmf = Windows.Forms.DialogResult.OK Then
@@ -193,6 +188,7 @@ Public Class frmNew
             Dim newThread As New Threading.Thread(AddressOf batchHashing)
             With newThread
                 .Name = "HashFiles"
+                .IsBackground = True
                 .Start()
             End With
         End If
@@ -269,6 +265,7 @@ Public Class frmNew
         comparer = New Threading.Thread(AddressOf cfrFiles)
         With comparer
             .Name = "MD5 Comparison"
+            .IsBackground = True
             .Start()
         End With
 
@@ -443,6 +440,7 @@ Public Class frmNew
         Dim coory As New Threading.Thread(AddressOf cfrText)
         With coory
             .Name = "MD5 Text Comparison"
+            .IsBackground = True
             .Start()
         End With
 
@@ -498,15 +496,24 @@ Public Class frmNew
 #Region "batchHashing"
     Private Sub batchHashing()
         hasherActive = True
-        For Each current As ListViewItem In lvFiles.Items
-            current.SubItems.Add("Hashing...")
-            ' Image indexes follow ilIcons: 4 is the wait icon, 0 OK, 1 error, 2 file not found.
-            current.ImageIndex = 4
-            ' Index 1 is the hash column. On a repeat run Add appends an extra subitem, but the
-            ' write still lands in index 1.
-            current.SubItems.Item(1).Text = hashFile(current.SubItems(0).Text)
-            current.ImageIndex = 0
-            current.EnsureVisible()
+        ' This runs on its own thread: the rows are taken, and each change to them made, on the
+        ' window's thread through Invoke, and only hashFile runs here.
+        For Each current As ListViewItem In Invoke(New Func(Of Object)(Function() lvFiles.Items.Cast(Of ListViewItem).ToArray()))
+            Invoke(New MethodInvoker(
+                Sub()
+                    current.SubItems.Add("Hashing...")
+                    ' Image indexes follow ilIcons: 4 is the wait icon, 0 OK, 1 error, 2 file not found.
+                    current.ImageIndex = 4
+                End Sub))
+            Dim hash As String = hashFile(current.SubItems(0).Text)
+            Invoke(New MethodInvoker(
+                Sub()
+                    ' Index 1 is the hash column. On a repeat run Add appends an extra subitem, but the
+                    ' write still lands in index 1.
+                    current.SubItems.Item(1).Text = hash
+                    current.ImageIndex = 0
+                    current.EnsureVisible()
+                End Sub))
         Next
         hasherActive = False
     End Sub
@@ -574,8 +581,9 @@ Public Class frmNew
                         End If
                     End Try
                 Case "xml"
-                    Dim xw As New Xml.XmlTextWriter(sfdMain.FileName, System.Text.Encoding.UTF8)
+                    Dim xw As Xml.XmlTextWriter = Nothing
                     Try
+                        xw = New Xml.XmlTextWriter(sfdMain.FileName, System.Text.Encoding.UTF8)
                         With xw
                             .Formatting = Xml.Formatting.Indented
                             .Indentation = 2
@@ -605,7 +613,9 @@ Public Class frmNew
                         MessageBox.Show("Unable to create the file, the error reported by the framework is:" & Environment.NewLine & ex2.ToString, "File error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         saved = False
                     Finally
-                        xw.Close()
+                        If Not xw Is Nothing Then
+                            xw.Close()
+                        End If
                     End Try
             End Select
 
@@ -656,48 +666,65 @@ Public Class frmNew
     ''' indexes 2 and 3.
     ''' </summary>
     Public Sub cfrFiles()
-        For Each i As ListViewItem In Me.lvCfrFiles.Items
-            i.SubItems.Add("")
-            i.SubItems.Add("")
-        Next
+        ' This and cfrText run on their own threads, so the window's controls are read and
+        ' changed on its thread through Invoke; cfrHasher does the same.
+        Invoke(New MethodInvoker(
+            Sub()
+                For Each i As ListViewItem In Me.lvCfrFiles.Items
+                    i.SubItems.Add("")
+                    i.SubItems.Add("")
+                Next
+            End Sub))
         cfrHasher(Me.lvCfrFiles)
     End Sub
 
     Public Sub cfrText()
-        Dim lvi As New ListViewItem
-        For Each row As DataRow In rowsFromTextBox(txtClip.Text, Me).Rows
-            ' The row's column 1 becomes the file name and column 0 the given hash.
-            lvi = lvCfrText.Items.Add(row.Item(1))
-            lvi.SubItems.Add(row.Item(0))
-            lvi.SubItems.Add("")
-            lvi.SubItems.Add("")
-        Next
+        Invoke(New MethodInvoker(
+            Sub()
+                Dim lvi As New ListViewItem
+                For Each row As DataRow In rowsFromTextBox(txtClip.Text, Me).Rows
+                    ' The row's column 1 becomes the file name and column 0 the given hash.
+                    lvi = lvCfrText.Items.Add(row.Item(1))
+                    lvi.SubItems.Add(row.Item(0))
+                    lvi.SubItems.Add("")
+                    lvi.SubItems.Add("")
+                Next
+            End Sub))
         cfrHasher(Me.lvCfrText)
     End Sub
 
-    Sub cfrHasher(ByRef destListView As ListView)
+    Sub cfrHasher(ByVal destListView As ListView)
         hasherActive = True
 
-        For Each lvi As ListViewItem In destListView.Items
-            lvi.ImageIndex = 4
-
-            lvi.SubItems(2).Text = "[Hashing...]"
+        For Each lvi As ListViewItem In Invoke(New Func(Of Object)(Function() destListView.Items.Cast(Of ListViewItem).ToArray()))
+            Invoke(New MethodInvoker(
+                Sub()
+                    lvi.ImageIndex = 4
+                    lvi.SubItems(2).Text = "[Hashing...]"
+                End Sub))
             If IO.File.Exists(lvi.SubItems(0).Text) Then
-                lvi.SubItems(2).Text = hashFile(lvi.SubItems(0).Text)
-                ' This is plain string equality, so the given hash must match the calculated one
-                ' in letter case as well as digits.
-                If lvi.SubItems(2).Text = lvi.SubItems(1).Text Then
-                    lvi.ImageIndex = 0
-                    lvi.SubItems(3).Text = "OK"
-                Else
-                    lvi.ImageIndex = 1
-                    lvi.SubItems(3).Text = "File does not match given hash"
-                End If
+                Dim hash As String = hashFile(lvi.SubItems(0).Text)
+                Invoke(New MethodInvoker(
+                    Sub()
+                        lvi.SubItems(2).Text = hash
+                        ' This is plain string equality, so the given hash must match the calculated one
+                        ' in letter case as well as digits.
+                        If lvi.SubItems(2).Text = lvi.SubItems(1).Text Then
+                            lvi.ImageIndex = 0
+                            lvi.SubItems(3).Text = "OK"
+                        Else
+                            lvi.ImageIndex = 1
+                            lvi.SubItems(3).Text = "File does not match given hash"
+                        End If
+                    End Sub))
             Else
-                lvi.ImageIndex = 2
-                ' "[]" in the calculated column marks a file that was not found.
-                lvi.SubItems(2).Text = "[]"
-                lvi.SubItems(3).Text = "File not found"
+                Invoke(New MethodInvoker(
+                    Sub()
+                        lvi.ImageIndex = 2
+                        ' "[]" in the calculated column marks a file that was not found.
+                        lvi.SubItems(2).Text = "[]"
+                        lvi.SubItems(3).Text = "File not found"
+                    End Sub))
             End If
 
         Next

@@ -49,8 +49,7 @@ Module modMain
 
     End Function
 
-    ' frmNew is the window the user sees: default form instances are kept per thread, and
-    ' cfrText calls this on its own thread.
+    ' frmNew is the window whose List page is read, which need not be the default instance.
     Public Function rowsFromTextBox(ByVal Text As String, ByVal frmNew As frmNew) As DataTable
         Dim dtAll As New DataTable
         dtAll.Columns.Add("hash")

@@ -13,6 +13,7 @@ Public Class ComparePagesTests
         IO.File.WriteAllLines(list, {"Title", "# comment", "", "  " & HashAbc & "__a.txt", "  " & HashAbc & "__b.txt", "  " & HashAbc & "__c.txt", "short"})
         Dim f As New frmNew
         f.Show()
+        Control.CheckForIllegalCrossThreadCalls = True
         f.tsbComp.PerformClick()
         f.txtSource.Text = list
         f.txtAddDir.Text = dir
@@ -53,6 +54,7 @@ Public Class ComparePagesTests
         Clipboard.SetText("# list" & n & n & HashAbc & "  a.txt" & n & HashAbc & "  b.txt" & n & "short")
         Dim f As New frmNew
         f.Show()
+        Control.CheckForIllegalCrossThreadCalls = True
         f.tsbList.PerformClick()
         f.btnPaste.PerformClick()
         f.NumericUpDown1.Value = 2

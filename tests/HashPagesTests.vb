@@ -50,6 +50,7 @@ Public Class HashPagesTests
         Dim dir As String = NewFolder()
         Dim f As New frmNew
         f.Show()
+        Control.CheckForIllegalCrossThreadCalls = True
         f.tsbFile.PerformClick()
         For Each name As String In {"a.txt", "b.txt", "a.txt"}
             f.lvFiles.Items.Add(IO.Path.Combine(dir, name))

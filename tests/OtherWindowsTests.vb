@@ -19,6 +19,8 @@ Public Class OtherWindowsTests
         Dim dir As String = NewFolder()
         Dim f As New frmFileRes
         f.FilesToHash = {IO.Path.Combine(dir, "a.txt"), IO.Path.Combine(dir, "b.txt")}
+        ' The worker thread must leave the controls to the form's thread.
+        Control.CheckForIllegalCrossThreadCalls = True
         f.Show()
         WaitFor(Function() f.btnCopy.Enabled)
         Assert.Equal({IO.Path.Combine(dir, "a.txt"), HashAbc}, Rows(f.lvMain)(0))
@@ -35,6 +37,7 @@ Public Class OtherWindowsTests
         Dim files(,) As String = {{IO.Path.Combine(dir, "a.txt"), IO.Path.Combine(dir, "b.txt"), IO.Path.Combine(dir, "c.txt")},
                                   {HashAbc, HashAbc, HashAbc}}
         Dim f As New frmComp(files)
+        Control.CheckForIllegalCrossThreadCalls = True
         f.Show()
         WaitFor(Function() f.lblWait.Text.StartsWith("Hashing complete"))
         Dim result As String()() = Rows(f.lvMain)
