@@ -30,7 +30,7 @@ Public Class frmNew
     End Sub
 
     'check for blank content
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMD5Single.TextChanged
+    Private Sub txtMD5Single_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMD5Single.TextChanged
         If txtMD5Single.Text.Length > 0 Then
             ' Same caption rule as txtString_TextChanged, here for btnHashSingle and
             ' btnClipSingle.
@@ -56,7 +56,7 @@ Public Class frmNew
     End Sub
 
     'handle dir selection
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddDir.Click
+    Private Sub cmdAddDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddDir.Click
         Dim fbd As New FolderBrowserDialog
         Dim fbr As DialogResult
         fbr = fbd.ShowDialog
@@ -150,7 +150,7 @@ Public Class frmNew
     End Sub
 
     'handle dir selection
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDir.Click
+    Private Sub btnDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDir.Click
         Dim fbd As New FolderBrowserDialog
         Dim ris As DialogResult
         ris = fbd.ShowDialog
@@ -229,7 +229,7 @@ Public Class frmNew
 #Region "Class 3 - Compare"
 
     'Handler for source selection
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompare.Click
+    Private Sub btnCompare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompare.Click
         Dim x As Integer = 0
         Dim comparer As Threading.Thread
 
@@ -736,7 +736,7 @@ Public Class frmNew
 
 
     'handle the clear button on tabString
-    Private Sub btnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClrText.Click
+    Private Sub btnClrText_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClrText.Click
         Me.txtUserText.Text = ""
     End Sub
     'handle the clear button on tabFile
@@ -773,7 +773,7 @@ Public Class frmNew
         Next
     End Sub
 
-    Private Sub tabIconts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbComp.Click, tsbFile.Click, tsbList.Click, tsbSingle.Click, tsbString.Click
+    Private Sub tabIcons_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbComp.Click, tsbFile.Click, tsbList.Click, tsbSingle.Click, tsbString.Click
         selectTab(CType(sender, ToolStripButton).Name)
     End Sub
 
@@ -797,10 +797,9 @@ Public Class frmNew
 
 
     ''' <summary>
-    ''' Despite the method name, this handles Enter, so the placeholder text is selected and
-    ''' replaced by the first keystroke.
+    ''' Selects the placeholder text on Enter, so the first keystroke replaces it.
     ''' </summary>
-    Private Sub txtUserText_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtUserText.Enter
+    Private Sub txtUserText_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles txtUserText.Enter
         txtUserText.SelectAll()
     End Sub
 
