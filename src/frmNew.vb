@@ -166,7 +166,6 @@ Public Class frmNew
 
     'Handle remove button
     Private Sub cmdRem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRem.Click
-        Dim sb As New StringBuilder
         Dim filename As ListViewItem
         If lvFiles.SelectedItems.Count > 0 Then
             For Each filename In lvFiles.SelectedItems
@@ -177,10 +176,6 @@ Public Class frmNew
 
     'handle data hashing
     Private Sub btnHafiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHafiles.Click
-        Dim md5 As New MD5Core
-        Dim txtcoll As New TextCollection
-        Dim sb As New StringBuilder
-
         ' Nothing starts for an empty list. Hashing runs on its own thread so the form keeps
         ' responding.
         If lvFiles.Items.Count > 0 Then
@@ -200,7 +195,6 @@ Public Class frmNew
 
     'hash button
     Private Sub btnHaStr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaStr.Click
-        Dim md5 As New MD5Core
         Select Case btnHaStr.Text.ToLower
             Case "hash"
                 txtString.Text = HashString(txtUserText.Text)
@@ -230,7 +224,6 @@ Public Class frmNew
 
     'Handler for source selection
     Private Sub btnCompare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompare.Click
-        Dim x As Integer = 0
         Dim comparer As Threading.Thread
 
         'PRE CHECKS
@@ -274,9 +267,6 @@ Public Class frmNew
 
     Private Sub ReadText(ByVal filePath As String)
         Dim sistream As New IO.StreamReader(filePath, System.Text.Encoding.UTF8)
-        Dim sb As New StringBuilder
-        Dim separ As Char = " "
-        Dim punto As Char = "."
         Dim xx As Integer
         Dim y As String = ""
         xx = 0
@@ -315,8 +305,6 @@ Public Class frmNew
                         End If
                     End If
                 End If
-
-                sb.Append(y & Environment.NewLine)
             Loop Until y Is Nothing
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -378,8 +366,6 @@ Public Class frmNew
         ' With no resolver, Load does not fetch external DTDs or entities referenced by the file.
         xDoc.XmlResolver = Nothing
         xDoc.Load(filePath)
-        Dim x As Integer = 0
-        Dim arr(1, -1) As String
         Dim node As Xml.XmlElement
 
         ' Each child of the first Hashes element is read by position: child 0 as the hash, child 1
@@ -544,7 +530,7 @@ Public Class frmNew
 #Region "save"
     Private Sub SaveRoutine()
         Dim fi As IO.FileInfo
-        Dim sw As IO.TextWriter
+        Dim sw As IO.TextWriter = Nothing
         Dim ris As DialogResult = sfdMain.ShowDialog
         If ris = Windows.Forms.DialogResult.OK Then
             saved = True

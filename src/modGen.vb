@@ -19,8 +19,4 @@ Public Module modGen
         End Function
     End Class
 
-    Public Class TextCollection
-        Inherits System.Collections.ObjectModel.Collection(Of String)
-    End Class
-
 End Module
