@@ -86,7 +86,7 @@ Public Class frmNew
 
 #End Region
 
-#Region "Class 1 - Multiple files"
+#Region "Multiple files"
 
     'handle browse for the single files
     Private Sub btnBrowseSingle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseSingle.Click
@@ -191,7 +191,7 @@ Public Class frmNew
 #End Region
 
 
-#Region "Class 2 - String"
+#Region "String"
 
     'hash button
     Private Sub btnHaStr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHaStr.Click
@@ -220,7 +220,7 @@ Public Class frmNew
 
 #End Region
 
-#Region "Class 3 - Compare"
+#Region "Compare"
 
     'Handler for source selection
     Private Sub btnCompare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompare.Click
@@ -434,7 +434,7 @@ Public Class frmNew
 
 #End Region
 
-#Region "Class 4 - Single file"
+#Region "Single file"
 
 
     Private Sub btnsClip_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClipSingle.Click, btnCpyStr.Click
