@@ -23,7 +23,7 @@ Public Class frmComp
     Private Grid() As ItemRow
     Private Structure ItemRow
         Dim Filename As String
-        Dim GiveHash As String
+        Dim GivenHash As String
         Dim CalcHash As String
         Dim icon As Short
         Dim Info As String
@@ -52,7 +52,7 @@ Public Class frmComp
         Dim k As Integer
         For k = 0 To mFilesArray.GetUpperBound(1)
             Grid(k).Filename = mFilesArray(0, k)
-            Grid(k).GiveHash = mFilesArray(1, k)
+            Grid(k).GivenHash = mFilesArray(1, k)
             ' This runs on MD5Thread: the list is changed on the form's thread through Invoke, and
             ' only the hashing stays here.
             Invoke(New MethodInvoker(
@@ -62,12 +62,12 @@ Public Class frmComp
                     ' match, 1 for a mismatch or row error, or 2 for a missing file.
                     n.ImageIndex = 4
                     n.SubItems.Add("[Hashing...]")
-                    n.SubItems.Add(Grid(k).GiveHash)
+                    n.SubItems.Add(Grid(k).GivenHash)
                     n.SubItems.Add("Hashing...")
                 End Sub))
             If IO.File.Exists(mFilesArray(0, k)) Then
                 Grid(k).CalcHash = Worker.HashFiles(mFilesArray(0, k))
-                If Grid(k).GiveHash = Grid(k).CalcHash Then
+                If Grid(k).GivenHash = Grid(k).CalcHash Then
                     Grid(k).Info = "OK"
                     Grid(k).icon = 0
                 Else
@@ -91,7 +91,7 @@ Public Class frmComp
             Invoke(New MethodInvoker(
                 Sub()
                     n.SubItems(1).Text = Grid(k).Info
-                    n.SubItems(2).Text = Grid(k).GiveHash
+                    n.SubItems(2).Text = Grid(k).GivenHash
                     n.SubItems(3).Text = Grid(k).CalcHash
                     n.ImageIndex = Grid(k).icon
                     n.EnsureVisible()

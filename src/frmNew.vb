@@ -266,22 +266,22 @@ Public Class frmNew
     End Sub
 
     Private Sub ReadText(ByVal filePath As String)
-        Dim sistream As New IO.StreamReader(filePath, System.Text.Encoding.UTF8)
-        Dim xx As Integer
-        Dim y As String = ""
-        xx = 0
+        Dim reader As New IO.StreamReader(filePath, System.Text.Encoding.UTF8)
+        Dim lineNumber As Integer
+        Dim line As String = ""
+        lineNumber = 0
         Try
             Do
-                xx += 1
-                y = sistream.ReadLine
-                If xx > Int32.Parse(Me.txtHeader.Text) Then
+                lineNumber += 1
+                line = reader.ReadLine
+                If lineNumber > Int32.Parse(Me.txtHeader.Text) Then
                     ' At end of file ReadLine returns Nothing, which VB's <> treats as equal to
                     ' "", so the final pass adds no row. This check also keeps Substring(0, 1)
                     ' below from running on an empty line.
-                    If y <> "" Then
-                        If Not y.Substring(0, 1) = "#" Then
+                    If line <> "" Then
+                        If Not line.Substring(0, 1) = "#" Then
                             'check lenght otherwise substring errors may crash the code
-                            If y.Length < Int32.Parse(Me.txtPre.Text) + 32 + Int32.Parse(Me.txtSuf.Text) + 1 Then
+                            If line.Length < Int32.Parse(Me.txtPre.Text) + 32 + Int32.Parse(Me.txtSuf.Text) + 1 Then
                                 'errore nella riga
                                 Me.lvCfrFiles.Items.Add("[Row Error]").SubItems.Add("[Row Error]")
                             Else
@@ -294,22 +294,22 @@ Public Class frmNew
                                 Me.lvCfrFiles.Items.Add( _
                                 IO.Path.Combine( _
                                 Me.txtAddDir.Text, _
-                                y.Substring( _
+                                line.Substring( _
                                     Int32.Parse(Me.txtPre.Text) + 32 + _
                                     Int32.Parse(Me.txtSuf.Text) _
                                     ) _
                                     ) _
                                 ).SubItems.Add( _
-                                    y.Substring(Int32.Parse(Me.txtPre.Text), 32))
+                                    line.Substring(Int32.Parse(Me.txtPre.Text), 32))
                             End If
                         End If
                     End If
                 End If
-            Loop Until y Is Nothing
+            Loop Until line Is Nothing
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         Finally
-            sistream.Close()
+            reader.Close()
         End Try
     End Sub
 
@@ -423,8 +423,8 @@ Public Class frmNew
     End Sub
 
     Private Sub btnComp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComp.Click
-        Dim coory As New Threading.Thread(AddressOf cfrText)
-        With coory
+        Dim textComparer As New Threading.Thread(AddressOf cfrText)
+        With textComparer
             .Name = "MD5 Text Comparison"
             .IsBackground = True
             .Start()
